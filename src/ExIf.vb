@@ -98,15 +98,24 @@ Class ExIf
     End Function
 
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
-        ' An empty or missing path throws here.
-        Dim file As Bitmap = New Bitmap(txtFile.Text)
+        ' An empty or missing path, or a file that is no picture, throws here; the label shows why.
+        Dim file As Bitmap
+        Try
+            file = New Bitmap(txtFile.Text)
+        Catch ex As Exception
+            lblOrientation.Text = ex.Message
+            Return
+        End Try
 
+        ' The pictures shown so far are released, and with them their file.
+        picOriginal.Image?.Dispose()
         picOriginal.Image = file
 
         Dim ori As ExifOrientations = ImageOrientation(file)
         lblOrientation.Text = ori.ToString
 
 
+        picOrientation.Image?.Dispose()
         picOrientation.Image = OrientationImage(ori)
 
 

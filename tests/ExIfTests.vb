@@ -65,6 +65,10 @@ Public Class ExIfTests
     Public Sub Öffnen_zeigt_Bild_und_Ausrichtung()
         Formulare.Rahmen.M_Bildausrichtung.PerformClick()
         Dim fenster As ExIf = Formulare.ExIf
+        ' The field's own "F" names no picture: the label says why, and nothing is shown.
+        fenster.btnOpen.PerformClick()
+        Assert.Null(fenster.picOriginal.Image)
+        Assert.NotEqual("Label1", fenster.lblOrientation.Text)
         fenster.txtFile.Text = Datei
         fenster.btnOpen.PerformClick()
         Assert.Equal(New Size(8, 8), fenster.picOriginal.Image.Size)
