@@ -18,8 +18,8 @@ Public Class ExIfTests
     <Fact>
     Public Sub ImageOrientation_liest_den_Tag()
         Using foto As New Bitmap(Datei), ohne As New Bitmap(8, 8)
-            Assert.Equal(6, CInt(exif.ImageOrientation(foto)))
-            Assert.Equal(0, CInt(exif.ImageOrientation(ohne)))
+            Assert.Equal(ExIf.ExifOrientations.RightTop, exif.ImageOrientation(foto))
+            Assert.Equal(ExIf.ExifOrientations.Unknown, exif.ImageOrientation(ohne))
         End Using
     End Sub
 
@@ -55,8 +55,8 @@ Public Class ExIfTests
 
     <Fact>
     Public Sub OrientationImage_ohne_Tag_zeigt_Fragezeichen()
-        Dim f As Bitmap = exif.OrientationImage(1)
-        Assert.True(Abweichungen(exif.OrientationImage(0), f) > 100)
+        Dim f As Bitmap = exif.OrientationImage(ExIf.ExifOrientations.TopLeft)
+        Assert.True(Abweichungen(exif.OrientationImage(ExIf.ExifOrientations.Unknown), f) > 100)
         ' A value outside 1 to 8 draws the upright F.
         Assert.Equal(0, Abweichungen(exif.OrientationImage(9), f))
     End Sub
@@ -73,7 +73,7 @@ Public Class ExIfTests
         fenster.btnOpen.PerformClick()
         Assert.Equal(New Size(8, 8), fenster.picOriginal.Image.Size)
         Assert.Equal("RightTop", fenster.lblOrientation.Text)
-        Assert.Equal(0, Abweichungen(fenster.picOrientation.Image, exif.OrientationImage(6)))
+        Assert.Equal(0, Abweichungen(fenster.picOrientation.Image, exif.OrientationImage(ExIf.ExifOrientations.RightTop)))
         fenster.Close()
     End Sub
 End Class
